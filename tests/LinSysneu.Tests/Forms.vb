@@ -26,6 +26,22 @@ Public MustInherit Class FormsTest
         Return LinSys_neu.My.Forms.LinSys010
     End Function
 
+    ''' <summary>
+    ''' Opens each task in turn, given as its Aufgabe label, its Text label and the control it shows:
+    ''' the click writes that Text label alone, disables the Aufgabe label and shows the control.
+    ''' </summary>
+    Protected Shared Sub AssertEachTaskOpens(tasks As Control()())
+        For Each task In tasks
+            For Each other In tasks
+                other(1).Text = ""
+            Next
+            RaiseClick(task(0))
+            Assert.False(task(0).Enabled, task(0).Name)
+            Assert.True(task(2).Visible, task(2).Name)
+            Assert.Equal({task(1).Name}, tasks.Where(Function(t) t(1).Text <> "").Select(Function(t) t(1).Name))
+        Next
+    End Sub
+
     Protected Shared Sub RaiseClick(control As Control)
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub

@@ -24,15 +24,7 @@ Public Class Page10Tests
             New Control() {page.Aufgabe2, page.Text2, page.Loesung2},
             New Control() {page.Aufgabe3, page.Text3, page.Loesung3},
             New Control() {page.Aufgabe4, page.Text4, page.Liste1}}
-        For Each problem In problems
-            For Each other In problems
-                other(1).Text = ""
-            Next
-            RaiseClick(problem(0))
-            Assert.False(problem(0).Enabled, problem(0).Name)
-            Assert.True(problem(2).Visible, problem(2).Name)
-            Assert.Equal({problem(1).Name}, problems.Where(Function(p) p(1).Text <> "").Select(Function(p) p(1).Name))
-        Next
+        AssertEachTaskOpens(problems)
         Assert.False(page.Loesung1.Visible)
         Assert.False(page.Eintrag10.Visible)
     End Sub

@@ -1,11 +1,10 @@
 Public Class Page2Tests
     Inherits FormsTest
 
-    ''' <summary>
-    ''' Each task: its Aufgabe label, its Text label, and the entry box or Lösung button it shows.
-    ''' </summary>
-    Private Shared Function Tasks(page As LinSys02) As Control()()
-        Return {
+    <Fact>
+    Public Sub Opening_a_task_writes_its_text_disables_its_label_and_shows_its_own_box_or_Loesung()
+        Dim page = OpenPage2()
+        AssertEachTaskOpens({
             New Control() {page.Aufgabe1, page.Text1, page.Eintrag1},
             New Control() {page.Aufgabe1a, page.Text1a, page.Loesung1a},
             New Control() {page.Aufgabe1b, page.Text1b, page.Eintrag5},
@@ -17,24 +16,7 @@ Public Class Page2Tests
             New Control() {page.Aufgabe3b, page.Text3b, page.Eintrag17},
             New Control() {page.Aufgabe4, page.Text4, page.Loesung4},
             New Control() {page.Aufgabe4a, page.Text4a, page.Eintrag21},
-            New Control() {page.Aufgabe4b, page.Text4b, page.Loesung4b}}
-    End Function
-
-    <Fact>
-    Public Sub Opening_a_task_writes_its_text_disables_its_label_and_shows_its_own_box_or_Loesung()
-        Dim page = OpenPage2()
-        Dim all = Tasks(page)
-        For Each task In all
-            Dim aufgabe = task(0), text = task(1), shown = task(2)
-            For Each other In all
-                other(1).Text = ""
-            Next
-            RaiseClick(aufgabe)
-            Assert.False(aufgabe.Enabled, aufgabe.Name)
-            Assert.True(shown.Visible, shown.Name)
-            Assert.Equal({text.Name}, all.Where(Function(t) t(1).Text <> "").Select(Function(t) t(1).Name))
-        Next
-        Assert.All(all, Sub(t) Assert.True(t(2).Visible, t(2).Name))
+            New Control() {page.Aufgabe4b, page.Text4b, page.Loesung4b}})
     End Sub
 
     <Fact>
