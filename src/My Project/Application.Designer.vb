@@ -6,5 +6,14 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.LinSys_neu.LinSys01
         End Sub
+
+        ''' <summary>
+        ''' Compatible text rendering, so that the bordered AutoSize Aufgabe labels draw their captions.
+        ''' </summary>
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering As Boolean
+            Get
+                Return True
+            End Get
+        End Property
     End Class
 End Namespace

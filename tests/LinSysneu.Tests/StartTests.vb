@@ -3,7 +3,8 @@ Public Class StartTests
 
     ''' <summary>
     ''' Runs the program's entry point. While its message loop runs, the overview's two links are
-    ''' clicked; closing the overview then ends the program, as it does for its main form.
+    ''' clicked and page 2's first Aufgabe caption must have room to be drawn; closing the overview
+    ''' then ends the program, as it does for its main form.
     ''' </summary>
     <Fact>
     Public Sub Start_shows_overview_whose_links_show_page_2_and_page_10()
@@ -17,6 +18,8 @@ Public Class StartTests
                     Assert.True(overview.Visible)
                     RaiseClick(overview.Seite2)
                     Assert.True(LinSys_neu.My.Forms.LinSys02.Visible)
+                    Dim caption = LinSys_neu.My.Forms.LinSys02.Aufgabe1
+                    Assert.True(caption.ClientSize.Height >= caption.Font.Height, "caption box too short to draw its text")
                     Assert.False(overview.Visible)
                     overview.Visible = True
                     RaiseClick(overview.Seite10)
