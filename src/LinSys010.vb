@@ -98,6 +98,14 @@ Public Class LinSys010
 
     End Sub
 
+    Private Sub LinSys010_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+
+        ' Closed by its window's close box, not by "zurück", the page leaves no form shown: the
+        ' hidden overview is then closed too, which ends the program.
+        If Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f IsNot Me AndAlso f.Visible) Then LinSys01.Close()
+
+    End Sub
+
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         p = Process.Start("calc.exe")

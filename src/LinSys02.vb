@@ -136,6 +136,13 @@ Public Class LinSys02
         Me.Close()
     End Sub
     ''' <summary>
+    ''' Closed by its window's close box, not by a link, the page leaves no form shown: the hidden
+    ''' overview is then closed too, which ends the program.
+    ''' </summary>
+    Private Sub LinSys02_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f IsNot Me AndAlso f.Visible) Then LinSys01.Close()
+    End Sub
+    ''' <summary>
     ''' The answer is checked only on Enter; other keys type normally. Empty input just prompts and
     ''' leaves the box editable. A wrong answer is overwritten with the correct one and locked, and
     ''' the solution button appears. A right answer is only locked, so no solution button appears

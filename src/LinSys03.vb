@@ -9,4 +9,11 @@ Public Class LinSys03
         LinSys01.Visible = True
         Me.Close()
     End Sub
+    ''' <summary>
+    ''' Closed by its window's close box, not by "zurück", the page leaves no form shown: the hidden
+    ''' overview is then closed too, which ends the program.
+    ''' </summary>
+    Private Sub LinSys03_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f IsNot Me AndAlso f.Visible) Then LinSys01.Close()
+    End Sub
 End Class
