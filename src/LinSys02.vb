@@ -149,7 +149,7 @@ Public Class LinSys02
     ''' for it. y = x + 5 and y = -x - 5 give 2x = -10, so x = -5 and y = 0; MaxLength 2 fits "-5".
     ''' </summary>
     Private Sub Eintrag1_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag1.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             If Eintrag1.Text = "-5" Then
                 MsgBox("Richtig")
                 Eintrag1.ReadOnly = True
@@ -171,7 +171,7 @@ Public Class LinSys02
     ''' y = -45. MaxLength 3 fits "-13".
     ''' </summary>
     Private Sub Eintrag5_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag5.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             If Eintrag5.Text = "-13" Then
                 MsgBox("Richtig")
                 Eintrag5.ReadOnly = True
@@ -192,7 +192,7 @@ Public Class LinSys02
     ''' Adding 4x - 6y = 8 and 4x + 6y = -8 gives 8x = 0, so x = 0 and y = -4/3.
     ''' </summary>
     Private Sub Eintrag9_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag9.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             If Eintrag9.Text = "0" Then
                 MsgBox("Richtig")
                 Eintrag9.ReadOnly = True
@@ -210,7 +210,7 @@ Public Class LinSys02
     End Sub
 
     Private Sub Eintrag13_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag13.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             ' The check is an exact string match, so the decimal comma is required: "-3.3" or
             ' "-3,30" counts as wrong. The answer comes from 2/3x + 3/5 = 4/7x + 2/7, so 2/21x =
             ' -11/35 and x = -231/70 = -3,3, giving y = -1,6. Eintrag13 has MaxLength 4, the
@@ -234,7 +234,7 @@ Public Class LinSys02
     ''' Adding both equations cancels y: x/3 = 0, so x = 0 and y = -18.
     ''' </summary>
     Private Sub Eintrag17_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag17.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             If Eintrag17.Text = "0" Then
                 MsgBox("Richtig")
                 Eintrag17.ReadOnly = True
@@ -254,7 +254,7 @@ Public Class LinSys02
     ''' Substituting y = 2 + 10x gives 5x + 1 + 5x = 11, so x = 1 and y = 12.
     ''' </summary>
     Private Sub Eintrag21_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag21.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             If Eintrag21.Text = "1" Then
                 MsgBox("Richtig")
                 Eintrag21.ReadOnly = True
