@@ -1,5 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports System.Runtime.CompilerServices
 ''' <summary>
 ''' Practice page with twelve tasks. Odd-numbered tasks ask for x in a one-line box that is checked
 ''' on Enter. Even-numbered tasks only offer the worked solution.
